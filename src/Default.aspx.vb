@@ -1,0 +1,5 @@
+Imports System.Web.UI
+
+Partial Public Class _Default
+    Inherits HRAPage
+End Class
