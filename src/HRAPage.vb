@@ -1,0 +1,3 @@
+Public Class HRAPage
+    Inherits Page
+End Class

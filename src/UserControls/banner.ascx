@@ -1,0 +1,2 @@
+<%@ Control Language="VB" %>
+<div class="banner">ZENNENIA Leather Pvt. Ltd.</div>
